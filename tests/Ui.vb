@@ -1,0 +1,35 @@
+Imports System.IO
+Imports System.Reflection
+Imports 多功能计算器_2._0
+
+' Helpers for driving the program's forms: message boxes are modal, so a timer answers each one
+' and keeps its text.
+Module Ui
+    Public ReadOnly IniPath As String = Path.Combine(Application.StartupPath, "sn.ini")
+
+    Function Messages(ByVal action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Using answer As New Timer With {.Interval = 50}
+            AddHandler answer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                        seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                        box.Close()
+                    Next
+                End Sub
+            answer.Start()
+            action()
+        End Using
+        Return seen
+    End Function
+
+    ' Starts the main window as the program does, on a trial begun the given number of days ago
+    ' (Nothing: no sn.ini yet), and returns it with the messages its start showed.
+    Function Start(ByVal daysAgo As Integer?, ByRef shown As List(Of String)) As MDIParent1
+        File.Delete(IniPath)
+        If daysAgo.HasValue Then File.WriteAllText(IniPath, "[a]" & vbLf & "dt=" & CStr(Today.AddDays(-daysAgo.Value)) & vbLf)
+        Dim main As New MDIParent1
+        shown = Messages(Sub() main.Show())
+        Return main
+    End Function
+End Module
