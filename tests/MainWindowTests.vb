@@ -38,3 +38,31 @@ Public Class MainWindowTests
         End Using
     End Sub
 End Class
+
+Public Class ToolbarTests
+
+    <Fact>
+    Sub CalculatorCompilesAndRunsTheExpression()
+        Using main = Start(Nothing, Nothing)
+            main.cacbox.Text = "1+2*3"
+            main.ToolStripButton3.PerformClick()
+            Assert.Equal("1+2*3 = 7", main.cacbox.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub DateCalculatorLinkStartsTheBrowserOnTheSite()
+        Dim log As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("IEXPLORE_LOG", log)
+        Using main = Start(Nothing, Nothing)
+            main.ToolStripButton1.PerformClick()
+            ClickLink(main.MdiChildren.OfType(Of Form1)().Single().LinkLabel1)
+            Dim waited = Stopwatch.StartNew()
+            While File.ReadAllText(log) = "" AndAlso waited.Elapsed.TotalSeconds < 10
+                Threading.Thread.Sleep(50)
+            End While
+            Assert.Equal("http://calc.example/" & vbLf, File.ReadAllText(log))
+        End Using
+        File.Delete(log)
+    End Sub
+End Class

@@ -32,4 +32,9 @@ Module Ui
         shown = Messages(Sub() main.Show())
         Return main
     End Function
+
+    ' Clicks a link as a user would, through the LinkClicked event of its label.
+    Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
 End Module
