@@ -257,12 +257,12 @@ Public Class Form2
         ' of throwing. Exit Sub at 808 keeps the success path from falling into that handler.
         On Error GoTo diao
         Dim a As Object = CInt(y1.Text)
-        Dim b As Object = CInt(y2.Text)
-        Dim c As Object = CInt(y3.Text)
 
 
         Select Case y4.SelectedIndex
-            Case 0
+            Case 1
+                Dim b As Object = CInt(y2.Text)
+                Dim c As Object = CInt(y3.Text)
                 Select Case y5.SelectedIndex
                     Case 0
                         y6.Text = a * b * c
@@ -273,12 +273,12 @@ Public Class Form2
                         y6.Text = (a * b + a * b + a * c + a * c + b * c + b * c)
                 End Select
 
-            Case 1
+            Case 0
                 Select Case y5.SelectedIndex
                     Case 0
                         y6.Text = a ^ 3
                     Case 1
-                        y6.Text = 6 * a
+                        y6.Text = 6 * a ^ 2
                 End Select
         End Select
         Exit Sub

@@ -24,6 +24,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub ClockShowsTheTimeInTheStatusBar()
+        Using main = Start(Nothing, Nothing)
+            WaitUntil(Function() main.ToolStripStatusLabel.Text <> "状态")
+            Assert.InRange(CDate(main.ToolStripStatusLabel.Text), Now.AddSeconds(-5), Now)
+        End Using
+    End Sub
+
+    <Fact>
     Sub RegistrationPanelTogglesAndRefusesAWrongCode()
         Dim shown As List(Of String) = Nothing
         Using main = Start(29, shown)
@@ -57,10 +65,7 @@ Public Class ToolbarTests
         Using main = Start(Nothing, Nothing)
             main.ToolStripButton1.PerformClick()
             ClickLink(main.MdiChildren.OfType(Of Form1)().Single().LinkLabel1)
-            Dim waited = Stopwatch.StartNew()
-            While File.ReadAllText(log) = "" AndAlso waited.Elapsed.TotalSeconds < 10
-                Threading.Thread.Sleep(50)
-            End While
+            WaitUntil(Function() File.ReadAllText(log) <> "")
             Assert.Equal("http://calc.example/" & vbLf, File.ReadAllText(log))
         End Using
         File.Delete(log)

@@ -33,6 +33,21 @@ Module Ui
         Return main
     End Function
 
+    ' Starts the main window and opens one of its child windows from the toolbar.
+    Function Open(Of T As Form)(ByVal pick As Func(Of MDIParent1, ToolStripButton), ByRef main As MDIParent1) As T
+        main = Start(Nothing, Nothing)
+        pick(main).PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
+    ' Lets the program's timers run until the condition holds, five seconds at most.
+    Sub WaitUntil(ByVal condition As Func(Of Boolean))
+        Dim waited = Stopwatch.StartNew()
+        While Not condition() AndAlso waited.Elapsed.TotalSeconds < 5
+            Application.DoEvents()
+        End While
+    End Sub
+
     ' Clicks a link as a user would, through the LinkClicked event of its label.
     Sub ClickLink(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
