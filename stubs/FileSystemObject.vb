@@ -4,7 +4,7 @@
 Imports System.IO
 Imports System.Runtime.InteropServices
 
-<ComVisible(True), ProgId("Scripting.FileSystemObject")>
+<ProgId("Scripting.FileSystemObject")>
 Public Class FileSystemObject
 
     Public Function GetAbsolutePathName(ByVal pathSpec As String) As String

@@ -14,12 +14,10 @@ Public Class ChildWindowTests
 End Class
 
 Public Class DateCalculatorTests
-    Implements IDisposable
-    Private main As MDIParent1
-    Private ReadOnly form As Form1 = Open(Of Form1)(Function(m) m.ToolStripButton1, main)
+    Inherits ChildWindowTest(Of Form1)
 
-    Sub Dispose() Implements IDisposable.Dispose
-        main.Dispose()
+    Sub New()
+        MyBase.New(Function(main) main.ToolStripButton1)
     End Sub
 
     <Fact>
@@ -71,12 +69,10 @@ Public Class DateCalculatorTests
 End Class
 
 Public Class ShapeCalculatorTests
-    Implements IDisposable
-    Private main As MDIParent1
-    Private ReadOnly form As Form2 = Open(Of Form2)(Function(m) m.ToolStripButton2, main)
+    Inherits ChildWindowTest(Of Form2)
 
-    Sub Dispose() Implements IDisposable.Dispose
-        main.Dispose()
+    Sub New()
+        MyBase.New(Function(main) main.ToolStripButton2)
     End Sub
 
     <Fact>
@@ -187,12 +183,10 @@ Public Class ShapeCalculatorTests
 End Class
 
 Public Class AngleCalculatorTests
-    Implements IDisposable
-    Private main As MDIParent1
-    Private ReadOnly form As Form3 = Open(Of Form3)(Function(m) m.ToolStripButton4, main)
+    Inherits ChildWindowTest(Of Form3)
 
-    Sub Dispose() Implements IDisposable.Dispose
-        main.Dispose()
+    Sub New()
+        MyBase.New(Function(main) main.ToolStripButton4)
     End Sub
 
     Private Function AddAngles(ByVal subtract As Boolean) As String

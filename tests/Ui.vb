@@ -29,15 +29,9 @@ Module Ui
         File.Delete(IniPath)
         If daysAgo.HasValue Then File.WriteAllText(IniPath, "[a]" & vbLf & "dt=" & CStr(Today.AddDays(-daysAgo.Value)) & vbLf)
         Dim main As New MDIParent1
+        AddHandler main.Disposed, Sub() File.Delete(IniPath)
         shown = Messages(Sub() main.Show())
         Return main
-    End Function
-
-    ' Starts the main window and opens one of its child windows from the toolbar.
-    Function Open(Of T As Form)(ByVal pick As Func(Of MDIParent1, ToolStripButton), ByRef main As MDIParent1) As T
-        main = Start(Nothing, Nothing)
-        pick(main).PerformClick()
-        Return main.MdiChildren.OfType(Of T)().Single()
     End Function
 
     ' Lets the program's timers run until the condition holds, five seconds at most.
@@ -53,3 +47,19 @@ Module Ui
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 End Module
+
+' Tests of a child window, opened from the main window's toolbar as a user opens it.
+Public MustInherit Class ChildWindowTest(Of T As Form)
+    Implements IDisposable
+    Private ReadOnly main As MDIParent1 = Start(Nothing, Nothing)
+    Protected ReadOnly form As T
+
+    Protected Sub New(ByVal pick As Func(Of MDIParent1, ToolStripButton))
+        pick(main).PerformClick()
+        form = main.MdiChildren.OfType(Of T)().Single()
+    End Sub
+
+    Sub Dispose() Implements IDisposable.Dispose
+        main.Dispose()
+    End Sub
+End Class
