@@ -9,11 +9,11 @@ Public Class Form1
             Case 1
                 k3.Text = DateDiff(DateInterval.Year, k1.Value, k2.Value, FirstDayOfWeek.Monday)
             Case 2
-                k3.Text = DateDiff(DateInterval.Day, k1.Value, k2.Value, FirstDayOfWeek.Monday)
+                k3.Text = DateDiff(DateInterval.Day, k1.Value.Date, k2.Value.Date, FirstDayOfWeek.Monday)
             Case 3
                 k3.Text = DateDiff(DateInterval.Month, k1.Value, k2.Value, FirstDayOfWeek.Monday)
             Case 4
-                k3.Text = DateDiff(DateInterval.WeekOfYear, k1.Value, k2.Value, FirstDayOfWeek.Monday)
+                k3.Text = DateDiff(DateInterval.WeekOfYear, k1.Value.Date, k2.Value.Date, FirstDayOfWeek.Monday)
         End Select
     End Sub
 

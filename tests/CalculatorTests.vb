@@ -34,6 +34,20 @@ Public Class DateCalculatorTests
         Assert.Equal({"0", "0", "73", "2", "10"}, results)
     End Sub
 
+    <Fact>
+    Sub IntervalCountsThePickedDatesWhateverTheTimeOfDay()
+        form.TabControl1.SelectedTab = form.TabPage2
+        form.k1.Value = #12/1/2026 10:00:01 AM#
+        form.k2.Value = #12/15/2026 10:00:00 AM#
+        Dim results As New List(Of String)
+        For Each unit In {2, 4}
+            form.k4.SelectedIndex = unit
+            form.Button1.PerformClick()
+            results.Add(form.k3.Text)
+        Next
+        Assert.Equal({"14", "2"}, results)
+    End Sub
+
     Private Function AddEachUnit(ByVal sign As Integer) As List(Of Date)
         form.TabControl1.SelectedTab = form.TabPage3
         form.w1.Value = #1/31/2026#
