@@ -20,32 +20,27 @@ Public Class DateCalculatorTests
         MyBase.New(Function(main) main.ToolStripButton1)
     End Sub
 
-    <Fact>
-    Sub IntervalInEachUnitOfTheList()
+    Private Function IntervalIn(ByVal units As Integer(), ByVal fromDate As Date, ByVal toDate As Date) As List(Of String)
         form.TabControl1.SelectedTab = form.TabPage2
-        form.k1.Value = #1/1/2026#
-        form.k2.Value = #3/15/2026#
+        form.k1.Value = fromDate
+        form.k2.Value = toDate
         Dim results As New List(Of String)
-        For unit = 0 To 4
+        For Each unit In units
             form.k4.SelectedIndex = unit
             form.Button1.PerformClick()
             results.Add(form.k3.Text)
         Next
-        Assert.Equal({"0", "0", "73", "2", "10"}, results)
+        Return results
+    End Function
+
+    <Fact>
+    Sub IntervalInEachUnitOfTheList()
+        Assert.Equal({"0", "0", "73", "2", "10"}, IntervalIn({0, 1, 2, 3, 4}, #1/1/2026#, #3/15/2026#))
     End Sub
 
     <Fact>
     Sub IntervalCountsThePickedDatesWhateverTheTimeOfDay()
-        form.TabControl1.SelectedTab = form.TabPage2
-        form.k1.Value = #12/1/2026 10:00:01 AM#
-        form.k2.Value = #12/15/2026 10:00:00 AM#
-        Dim results As New List(Of String)
-        For Each unit In {2, 4}
-            form.k4.SelectedIndex = unit
-            form.Button1.PerformClick()
-            results.Add(form.k3.Text)
-        Next
-        Assert.Equal({"14", "2"}, results)
+        Assert.Equal({"14", "2"}, IntervalIn({2, 4}, #12/1/2026 10:00:01 AM#, #12/15/2026 10:00:00 AM#))
     End Sub
 
     Private Function AddEachUnit(ByVal sign As Integer) As List(Of Date)
