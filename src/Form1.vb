@@ -19,7 +19,8 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Subtracting reuses the add cases with the count negated. The cases follow the w4 item
-        ' order 年,季,月,日,周. CInt throws on empty or non-numeric text.
+        ' order 年,季,月,日,周. Empty or non-numeric text shows 出错了.
+        On Error GoTo diao
         If w2.SelectedIndex = 0 Then
             Select Case w4.SelectedIndex
                 Case 0
@@ -47,6 +48,9 @@ Public Class Form1
                     w5.Value = DateAdd(DateInterval.WeekOfYear, CInt(w3.Text) * -1, w1.Value)
             End Select
         End If
+        Exit Sub
+diao:
+        MsgBox("出错了")
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

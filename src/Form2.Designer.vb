@@ -175,7 +175,7 @@ Partial Class Form2
         '
         Me.o3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.o3.FormattingEnabled = True
-        Me.o3.Items.AddRange(New Object() {"π=3", "π=3.14", "π=3.1415", "π=3.1415926", "π=3.14141592653"})
+        Me.o3.Items.AddRange(New Object() {"π=3", "π=3.14", "π=3.1415", "π=3.1415926", "π=3.141592653"})
         Me.o3.Location = New System.Drawing.Point(6, 70)
         Me.o3.Name = "o3"
         Me.o3.Size = New System.Drawing.Size(199, 20)
@@ -468,7 +468,7 @@ Partial Class Form2
         '
         Me.v3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.v3.FormattingEnabled = True
-        Me.v3.Items.AddRange(New Object() {"π=3", "π=3.14", "π=3.1415", "π=3.1415926", "π=3.14141592653"})
+        Me.v3.Items.AddRange(New Object() {"π=3", "π=3.14", "π=3.1415", "π=3.1415926", "π=3.141592653"})
         Me.v3.Location = New System.Drawing.Point(6, 74)
         Me.v3.Name = "v3"
         Me.v3.Size = New System.Drawing.Size(98, 20)

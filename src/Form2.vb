@@ -31,16 +31,18 @@ Public Class Form2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Sizes may be decimal. Non-numeric text, such as a placeholder label, shows 出错了.
+        On Error GoTo diao
         Select Case r1.SelectedIndex
             Case -1
             Case 0
-                ' CInt rounds decimal input to whole numbers before multiplying, for example "2.5"
-                ' becomes 2. Non-numeric text, such as a placeholder label, throws here because
-                ' nothing catches it.
-                r5.Text = CInt(r3.Text) * CInt(r2.Text)
+                r5.Text = CDbl(r3.Text) * CDbl(r2.Text)
             Case 1
-                r5.Text = (CInt(r2.Text) ^ 2)
+                r5.Text = (CDbl(r2.Text) ^ 2)
         End Select
+        Exit Sub
+diao:
+        MsgBox("出错了")
     End Sub
 
     ''' <summary>
@@ -109,18 +111,21 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        On Error GoTo diao
         Select Case c1.SelectedIndex
             Case -1
             Case 0
                 ' "/" always divides as Double, so an odd product keeps its half. For example,
                 ' upper 3, lower 4 and height 3 give (3+4)*3/2 = 10.5.
-                c5.Text = ((CInt(c2.Text) + CInt(c3.Text)) * CInt(c4.Text)) / 2
+                c5.Text = ((CDbl(c2.Text) + CDbl(c3.Text)) * CDbl(c4.Text)) / 2
             Case 1
-                c5.Text = CInt(c2.Text) * CInt(c4.Text)
+                c5.Text = CDbl(c2.Text) * CDbl(c4.Text)
             Case 2
-                c5.Text = (CInt(c2.Text) * CInt(c4.Text)) / 2
+                c5.Text = (CDbl(c2.Text) * CDbl(c4.Text)) / 2
         End Select
-
+        Exit Sub
+diao:
+        MsgBox("出错了")
     End Sub
 
     Private Sub c2_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles c2.Click
@@ -150,6 +155,7 @@ Public Class Form2
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' These defaults apply when a list has no selection. Pi stays 3, and with no input mode
         ' chosen the radius stays 1 and the typed text is not read.
+        On Error GoTo diao
         Dim pai As Object = 3
         Dim a As Object = 1
         Select Case o3.SelectedIndex
@@ -167,14 +173,17 @@ Public Class Form2
 
         Select Case o1.SelectedIndex
             Case 0
-                a = CInt(o2.Text)
+                a = CDbl(o2.Text)
             Case 1
                 ' A diameter is halved to a radius. For example, diameter 10 with pi 3.14 gives
                 ' 3.14*5*5 = 78.5.
-                a = CInt(o2.Text) / 2
+                a = CDbl(o2.Text) / 2
         End Select
 
         o4.Text = pai * a * a
+        Exit Sub
+diao:
+        MsgBox("出错了")
     End Sub
 
     Private Sub o1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles o1.SelectedIndexChanged
@@ -213,9 +222,11 @@ Public Class Form2
     '--------------------------------------------------------------
 #Region "v"
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        On Error GoTo diao
         Dim pai As Object = 3
         Dim a As Object = 1
         Dim b
+        Dim h As Object = CDbl(v4.Text)
         Select Case v3.SelectedIndex
             Case 0
                 pai = 3
@@ -231,13 +242,13 @@ Public Class Form2
 
         Select Case v1.SelectedIndex
             Case 0
-                a = CInt(v2.Text)
+                a = CDbl(v2.Text)
             Case 1
-                a = CInt(v2.Text) / 2
+                a = CDbl(v2.Text) / 2
         End Select
 
-        ' b scales only the volume term: 1 for a cylinder, 1/3 for a cone. With no shape chosen it
-        ' stays 1. For example, radius 2, pi 3 and a cone give 3*2*2/3 = 4.
+        ' b scales the volume: 1 for a cylinder, 1/3 for a cone. With no shape chosen it stays 1.
+        ' h is the height in v4. For example, radius 3, height 4, pi 3 and a cone give 3*3*3*4/3 = 36.
         b = 1
         Select Case v5.SelectedIndex
             Case 0
@@ -246,7 +257,13 @@ Public Class Form2
                 b = 1 / 3
         End Select
 
-        v6.Text = ("体积:" & pai * a * a * b & " 表面积：" & (pai * a * a * 2 + 2 * pai * a))
+        ' A cone has one base and a side of slant height Sqrt(a*a+h*h): 27+45 = 72 in the example.
+        Dim s As Object = pai * a * a * 2 + 2 * pai * a * h
+        If v5.SelectedIndex = 1 Then s = pai * a * a + pai * a * Math.Sqrt(a * a + h * h)
+        v6.Text = ("体积:" & pai * a * a * h * b & " 表面积：" & s)
+        Exit Sub
+diao:
+        MsgBox("出错了")
     End Sub
 #End Region
 
@@ -256,13 +273,13 @@ Public Class Form2
         ' Any failed conversion or arithmetic below jumps to diao and shows a message box instead
         ' of throwing. Exit Sub at 808 keeps the success path from falling into that handler.
         On Error GoTo diao
-        Dim a As Object = CInt(y1.Text)
+        Dim a As Object = CDbl(y1.Text)
 
 
         Select Case y4.SelectedIndex
             Case 1
-                Dim b As Object = CInt(y2.Text)
-                Dim c As Object = CInt(y3.Text)
+                Dim b As Object = CDbl(y2.Text)
+                Dim c As Object = CDbl(y3.Text)
                 Select Case y5.SelectedIndex
                     Case 0
                         y6.Text = a * b * c

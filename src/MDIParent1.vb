@@ -135,6 +135,8 @@ Public Class MDIParent1
     Function Calculate(ByVal expression As String)
         Dim clsName As String = "clsF"
         Dim funName As String = "funCal"
+        ' Only numbers and operators go into the source, so nothing but arithmetic is compiled and run.
+        If Not RegularExpressions.Regex.IsMatch(expression, "^([0-9. ()+\-*/\\^=<>]|Mod)*$", RegularExpressions.RegexOptions.IgnoreCase) Then Return "出错了"
         Dim sbStr As New Text.StringBuilder
         sbStr.Append("public   class   " & clsName & vbCrLf)
         sbStr.Append("         public  function " & funName & "() as object" & vbCrLf)
@@ -145,8 +147,9 @@ Public Class MDIParent1
         Dim pc As VBCodeProvider = New VBCodeProvider
         Dim cp As CompilerParameters = New CompilerParameters
         cp.GenerateExecutable = False
-        cp.GenerateInMemory = False
+        cp.GenerateInMemory = True
         Dim cr As CompilerResults = pc.CompileAssemblyFromSource(cp, sbStr.ToString)
+        If cr.Errors.HasErrors Then Return "出错了"
         Dim ass As Reflection.Assembly = cr.CompiledAssembly
         Dim obj = ass.CreateInstance(clsName)
         Dim typ As Type = obj.GetType

@@ -68,6 +68,18 @@ Public Class DateCalculatorTests
     End Sub
 
     <Fact>
+    Sub AddWithNoAmountTellsOfAnError()
+        form.TabControl1.SelectedTab = form.TabPage3
+        form.w1.Value = #1/31/2026#
+        form.w2.SelectedIndex = 0
+        form.w4.SelectedIndex = 3
+        form.w3.Text = ""
+        Dim before = form.w5.Value
+        Assert.Equal({"出错了"}, Messages(Sub() form.Button2.PerformClick()))
+        Assert.Equal(before, form.w5.Value)
+    End Sub
+
+    <Fact>
     Sub CountdownShowsTheTimeLeftOnATick()
         form.TabControl1.SelectedTab = form.TabPage4
         form.s1.Value = Now.AddSeconds(90061)
@@ -121,17 +133,31 @@ Public Class ShapeCalculatorTests
         form.o3.SelectedIndex = 1
         form.Button3.PerformClick()
         Assert.Equal("78.5", form.o4.Text)
+        ' The last π is the value its entry shows.
+        form.o2.Text = "2"
+        form.o3.SelectedIndex = 4
+        form.Button3.PerformClick()
+        Assert.Equal(form.o3.Text, "π=" & form.o4.Text)
     End Sub
 
-    <Fact>
-    Sub ConeVolumeAndSurface()
+    Private Function CylinderOrCone(ByVal shape As Integer, ByVal radius As String, ByVal height As String, ByVal pi As Integer) As String
         form.TabControl1.SelectedTab = form.TabPage3
         form.v1.SelectedIndex = 0
-        form.v2.Text = "2"
-        form.v3.SelectedIndex = 0
-        form.v5.SelectedIndex = 1
+        form.v2.Text = radius
+        form.v4.Text = height
+        form.v3.SelectedIndex = pi
+        form.v5.SelectedIndex = shape
         form.Button4.PerformClick()
-        Assert.Equal("体积:4 表面积：36", form.v6.Text)
+        Return form.v6.Text
+    End Function
+
+    <Fact>
+    Sub CylinderAndConeVolumeAndSurfaceFromTheHeight()
+        Assert.Equal("体积:36 表面积：60", CylinderOrCone(0, "2", "3", 0))
+        Assert.Equal("体积:36 表面积：72", CylinderOrCone(1, "3", "4", 0))
+        ' The last π is the value its entry shows.
+        Dim result = CylinderOrCone(0, "1", "1", 4)
+        Assert.StartsWith(form.v3.Text.Replace("π=", "体积:") & " ", result)
     End Sub
 
     Private Function Solid(ByVal kind As Integer, ByVal sizes As String()) As String()
@@ -158,6 +184,28 @@ Public Class ShapeCalculatorTests
     <Fact>
     Sub TextThatIsNoNumberTellsOfAnError()
         Assert.Equal({"出错了", "出错了"}, Solid(1, {"2", "宽", "4"}))
+        ' Each plane shape and the cylinder with its label text, or an empty height, left in a box.
+        form.TabControl1.SelectedTab = form.r4
+        form.r1.SelectedIndex = 0
+        form.c1.SelectedIndex = 0
+        form.o1.SelectedIndex = 0
+        Dim shown = Messages(Sub()
+                                 form.Button1.PerformClick()
+                                 form.Button2.PerformClick()
+                                 form.Button3.PerformClick()
+                             End Sub)
+        shown.AddRange(Messages(Sub() CylinderOrCone(0, "2", "", 0)))
+        Assert.Equal({"出错了", "出错了", "出错了", "出错了"}, shown)
+    End Sub
+
+    <Fact>
+    Sub DecimalSizesKeepTheirFraction()
+        Assert.Equal({"0.125", "1.5"}, Solid(0, {"0.5"}))
+        form.TabControl1.SelectedTab = form.r4
+        form.r1.SelectedIndex = 1
+        form.r2.Text = "2.5"
+        form.Button1.PerformClick()
+        Assert.Equal("6.25", form.r5.Text)
     End Sub
 
     <Fact>
@@ -198,16 +246,21 @@ Public Class AngleCalculatorTests
         MyBase.New(Function(main) main.ToolStripButton4)
     End Sub
 
-    Private Function AddAngles(ByVal subtract As Boolean) As String
-        Dim parts As String() = {"10", "59", "70", "1", "0", "0"}
+    ' The result, or the message shown in its place.
+    Private Function Shown(ByVal button As Button, ByVal result As TextBox) As String
+        Dim messages = Ui.Messages(Sub() button.PerformClick())
+        Return If(messages.Any(), messages.Single(), result.Text)
+    End Function
+
+    Private Function AddAngles(ByVal subtract As Boolean, Optional ByVal parts As String() = Nothing) As String
+        parts = If(parts, {"10", "59", "70", "1", "0", "0"})
         Dim boxes As TextBox() = {form.s1, form.s2, form.s3, form.s4, form.s5, form.s6}
         For i = 0 To 5
             boxes(i).Text = parts(i)
         Next
         form.t1.Checked = Not subtract
         form.t2.Checked = subtract
-        form.Button1.PerformClick()
-        Return form.s7.Text
+        Return Shown(form.Button1, form.s7)
     End Function
 
     <Fact>
@@ -218,6 +271,12 @@ Public Class AngleCalculatorTests
     <Fact>
     Sub SubtractTakesTheSecondAngleAway()
         Assert.Equal("10°0′10″", AddAngles(True))
+        Assert.Equal("8°59′30″", AddAngles(True, {"10", "0", "0", "1", "0", "30"}))
+    End Sub
+
+    <Fact>
+    Sub AnEmptyBoxTellsOfAnError()
+        Assert.Equal("出错了", AddAngles(False, {"10", "", "0", "1", "0", "0"}))
     End Sub
 
     Private Function Scale(ByVal angle As String(), ByVal factor As String, ByVal divide As Boolean) As String
@@ -227,8 +286,7 @@ Public Class AngleCalculatorTests
         form.x4.Text = factor
         form.x5.Checked = Not divide
         form.x6.Checked = divide
-        form.Button2.PerformClick()
-        Return form.x7.Text
+        Return Shown(form.Button2, form.x7)
     End Function
 
     <Fact>
@@ -239,5 +297,9 @@ Public Class AngleCalculatorTests
     <Fact>
     Sub DivideTakesTheReciprocal()
         Assert.Equal("10°10′10″", Scale({"30", "30", "30"}, "3", True))
+        ' What is left of a degree or minute is carried down; seconds are carried up only whole.
+        Assert.Equal("0°30′0″", Scale({"1", "0", "0"}, "2", True))
+        Assert.Equal("0°0′59.5″", Scale({"0", "0", "119"}, "2", True))
+        Assert.Equal("出错了", Scale({"1", "0", "0"}, "0", True))
     End Sub
 End Class

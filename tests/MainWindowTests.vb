@@ -59,6 +59,17 @@ Public Class ToolbarTests
     End Sub
 
     <Fact>
+    Sub CalculatorTellsOfAnErrorForWhatIsNoArithmetic()
+        Using main = Start(Nothing, Nothing)
+            For Each expression In {"1+", "Now"}
+                main.cacbox.Text = expression
+                main.ToolStripButton3.PerformClick()
+                Assert.Equal(expression & " = 出错了", main.cacbox.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Sub DateCalculatorLinkStartsTheBrowserOnTheSite()
         Dim log As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("IEXPLORE_LOG", log)
