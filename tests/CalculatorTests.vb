@@ -108,6 +108,10 @@ Public Class ShapeCalculatorTests
         form.r2.Text = "3"
         form.Button1.PerformClick()
         Assert.Equal("9", form.r5.Text)
+        ' A decimal side keeps its fraction.
+        form.r2.Text = "2.5"
+        form.Button1.PerformClick()
+        Assert.Equal("6.25", form.r5.Text)
     End Sub
 
     <Fact>
@@ -201,11 +205,6 @@ Public Class ShapeCalculatorTests
     <Fact>
     Sub DecimalSizesKeepTheirFraction()
         Assert.Equal({"0.125", "1.5"}, Solid(0, {"0.5"}))
-        form.TabControl1.SelectedTab = form.r4
-        form.r1.SelectedIndex = 1
-        form.r2.Text = "2.5"
-        form.Button1.PerformClick()
-        Assert.Equal("6.25", form.r5.Text)
     End Sub
 
     <Fact>
