@@ -271,7 +271,7 @@ diao:
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Any failed conversion or arithmetic below jumps to diao and shows a message box instead
-        ' of throwing. Exit Sub at 808 keeps the success path from falling into that handler.
+        ' of throwing. Exit Sub keeps the success path from falling into that handler.
         On Error GoTo diao
         Dim a As Object = CDbl(y1.Text)
 
