@@ -55,7 +55,7 @@ diao:
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         wer = s1.Value
-        ' wer must be set before the timer starts, because every tick casts it to Date.
+        ' wer must be set before the timer starts, because every tick reads it as a Date.
         Timer1.Enabled = True
     End Sub
 
@@ -64,7 +64,7 @@ diao:
         ' Each part is target minus now, because DateDiff runs from wer to now and is then
         ' negated. Mod keeps only the remainder per unit, so 90061 seconds ahead shows 1天1时1分1秒.
         ' Once the target has passed, the parts turn negative.
-        s2.Text = DateDiff(DateInterval.Day, CType(wer, Date), CType(uni, Date)) * -1 & "天" & DateDiff(DateInterval.Hour, CType(wer, Date), CType(uni, Date)) * -1 Mod 24 & "时" & DateDiff(DateInterval.Minute, CType(wer, Date), CType(uni, Date)) * -1 Mod 60 & "分" & DateDiff(DateInterval.Second, CType(wer, Date), CType(uni, Date)) * -1 Mod 60 & "秒"
+        s2.Text = DateDiff(DateInterval.Day, wer, uni) * -1 & "天" & DateDiff(DateInterval.Hour, wer, uni) * -1 Mod 24 & "时" & DateDiff(DateInterval.Minute, wer, uni) * -1 Mod 60 & "分" & DateDiff(DateInterval.Second, wer, uni) * -1 Mod 60 & "秒"
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
