@@ -1,5 +1,5 @@
 Public Class Form1
-    Public wer As Object
+    Public target As Object
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Case numbers follow the k4 item order 季,年,日,月,周, which differs from w4. With nothing
         ' selected, no case runs. Monday only affects weeks.
@@ -54,17 +54,17 @@ diao:
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        wer = s1.Value
-        ' wer must be set before the timer starts, because every tick reads it as a Date.
+        target = s1.Value
+        ' target must be set before the timer starts, because every tick reads it as a Date.
         Timer1.Enabled = True
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim uni As Object = Now
-        ' Each part is target minus now, because DateDiff runs from wer to now and is then
+        Dim current As Object = Now
+        ' Each part is target minus now, because DateDiff runs from target to now and is then
         ' negated. Mod keeps only the remainder per unit, so 90061 seconds ahead shows 1天1时1分1秒.
         ' Once the target has passed, the parts turn negative.
-        s2.Text = DateDiff(DateInterval.Day, wer, uni) * -1 & "天" & DateDiff(DateInterval.Hour, wer, uni) * -1 Mod 24 & "时" & DateDiff(DateInterval.Minute, wer, uni) * -1 Mod 60 & "分" & DateDiff(DateInterval.Second, wer, uni) * -1 Mod 60 & "秒"
+        s2.Text = DateDiff(DateInterval.Day, target, current) * -1 & "天" & DateDiff(DateInterval.Hour, target, current) * -1 Mod 24 & "时" & DateDiff(DateInterval.Minute, target, current) * -1 Mod 60 & "分" & DateDiff(DateInterval.Second, target, current) * -1 Mod 60 & "秒"
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
