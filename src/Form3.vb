@@ -65,7 +65,6 @@ diao:
 
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim cmd As String = "iexplore.exe http://calc.example/"
-        Shell(cmd, AppWinStyle.NormalFocus, False, -1)
+        Shell("iexplore.exe http://calc.example/", AppWinStyle.NormalFocus, False, -1)
     End Sub
 End Class

@@ -154,8 +154,7 @@ Public Class MDIParent1
         Dim obj = ass.CreateInstance(clsName)
         Dim typ As Type = obj.GetType
         Dim method As Reflection.MethodInfo = typ.GetMethod(funName)
-        Dim pars() As Object = Nothing
-        Dim res = method.Invoke(obj, pars)
+        Dim res = method.Invoke(obj, Nothing)
         GC.Collect()
         Return res
     End Function
