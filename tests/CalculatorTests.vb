@@ -171,11 +171,9 @@ Public Class ShapeCalculatorTests
         For i = 0 To sizes.Length - 1
             boxes(i).Text = sizes(i)
         Next
-        ' Each result, or the message shown in its place.
         Return {0, 1}.Select(Function(measure)
                                  form.y5.SelectedIndex = measure
-                                 Dim shown = Messages(Sub() form.Button5.PerformClick())
-                                 Return If(shown.Any(), shown.Single(), form.y6.Text)
+                                 Return Shown(form.Button5, form.y6)
                              End Function).ToArray()
     End Function
 
@@ -244,12 +242,6 @@ Public Class AngleCalculatorTests
     Sub New()
         MyBase.New(Function(main) main.ToolStripButton4)
     End Sub
-
-    ' The result, or the message shown in its place.
-    Private Function Shown(ByVal button As Button, ByVal result As TextBox) As String
-        Dim messages = Ui.Messages(Sub() button.PerformClick())
-        Return If(messages.Any(), messages.Single(), result.Text)
-    End Function
 
     Private Function AddAngles(ByVal subtract As Boolean, Optional ByVal parts As String() = Nothing) As String
         parts = If(parts, {"10", "59", "70", "1", "0", "0"})

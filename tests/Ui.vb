@@ -59,6 +59,12 @@ Public MustInherit Class ChildWindowTest(Of T As Form)
         form = main.MdiChildren.OfType(Of T)().Single()
     End Sub
 
+    ' Clicks the button and returns the result, or the message shown in its place.
+    Protected Function Shown(ByVal button As Button, ByVal result As TextBox) As String
+        Dim messages = Ui.Messages(Sub() button.PerformClick())
+        Return If(messages.Any(), messages.Single(), result.Text)
+    End Function
+
     Sub Dispose() Implements IDisposable.Dispose
         main.Dispose()
     End Sub
