@@ -249,17 +249,18 @@ diao:
 
         ' b scales the volume: 1 for a cylinder, 1/3 for a cone. With no shape chosen it stays 1.
         ' h is the height in v4. For example, radius 3, height 4, pi 3 and a cone give 3*3*3*4/3 = 36.
+        ' s is the surface: a cone has one base and a side of slant height Sqrt(a*a+h*h), 27+45 = 72
+        ' in the example.
         b = 1
+        Dim s As Object = pai * a * a * 2 + 2 * pai * a * h
         Select Case v5.SelectedIndex
             Case 0
                 b = 1
             Case 1
                 b = 1 / 3
+                s = pai * a * a + pai * a * Math.Sqrt(a * a + h * h)
         End Select
 
-        ' A cone has one base and a side of slant height Sqrt(a*a+h*h): 27+45 = 72 in the example.
-        Dim s As Object = pai * a * a * 2 + 2 * pai * a * h
-        If v5.SelectedIndex = 1 Then s = pai * a * a + pai * a * Math.Sqrt(a * a + h * h)
         v6.Text = ("体积:" & pai * a * a * h * b & " 表面积：" & s)
         Exit Sub
 diao:
